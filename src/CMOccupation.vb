@@ -1,0 +1,295 @@
+Imports Microsoft.VisualBasic
+Imports System
+Imports System.Data
+Imports Microsoft.Data.SqlClient
+
+''' <summary>
+''' The CMOccupation object represents CMOccupation table in database.
+''' </summary>
+Public Class CMOccupation
+	Inherits CMOccupationBase
+
+#Region "Constructors"
+    ''' <summary>
+    ''' Guid.ToString gives the 36-character hyphenated form, for example 8-4-4-4-12 hex digits.
+    ''' This fits the 50-character OccID output in ExisteByOccCodeOnly.
+    ''' </summary>
+    Public Shared Function NewID() As String
+		Return Guid.NewGuid().ToString()
+	End Function
+
+#End Region
+
+#Region "Public methods"
+    Public Shared Function RowCount() As Integer
+        Dim result As Integer
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMRowCountCMOccupation", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+
+                    ' Execute the command and get value
+                    result = Convert.ToInt32(cmd.ExecuteScalar)
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("RowCount", ex)
+            ' Nothing on an Integer is 0, so a failed count looks the same as an empty table.
+            result = Nothing
+        End Try
+
+        Return result
+    End Function
+
+    Public Shared Function GetAllCMOccupationSearch() As DataTable
+        Dim result As DataTable
+        Dim dataTable As DataTable
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMGetAllCMOccupationSearch", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+
+                    ' Execute the command and use a SqlDataAdapter to fill a DataTable
+                    dataTable = New DataTable
+
+                    Using da As New SqlDataAdapter(cmd)
+                        ' Fill loads only the first result set into this table.
+                        da.Fill(dataTable)
+                    End Using
+
+                    ' Set the results
+                    dataTable.PrimaryKey = New DataColumn() {dataTable.Columns("OccID")}
+                    result = dataTable
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("GetAllCMOccupationSearch", ex)
+            result = Nothing
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Gets a OccName using OccID.
+    ''' </summary>
+    Public Shared Function GetOccNameByOccID(OccID As String) As String
+        Dim result As String
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMGetNameCMOccupation_ByOccID", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+
+                    cmd.Parameters.AddWithValue("@OccID", OccID)
+                    ' The output holds at most 200 characters, so a longer name comes back cut
+                    ' short.
+                    cmd.Parameters.Add("@OccName", SqlDbType.NVarChar, 200).Direction = ParameterDirection.Output
+
+                    cmd.ExecuteNonQuery()
+
+                    ' A null output, as when no occupation matches, gives an empty string.
+                    If cmd.Parameters("@OccName").Value IsNot DBNull.Value Then
+                        result = cmd.Parameters("@OccName").Value.ToString()
+                    Else
+                        result = String.Empty
+                    End If
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("GetOccNameByOccID", ex)
+            ' An error also gives an empty string, the same as "no such occupation".
+            result = String.Empty
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Check OccCode is already existed
+    ''' </summary>
+    Public Shared Function ExisteByOccCode(OccID As String, OccCode As String) As Boolean
+        Dim result As Boolean
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMExistsCMOccupation_ByOccCode", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.Parameters.AddWithValue("@OccID", OccID)
+                    ' OccID is passed along with the code, and how it affects the match is decided
+                    ' by the procedure.
+                    cmd.Parameters.AddWithValue("@OccCode", OccCode)
+
+                    ' Execute the command and get value
+                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("ExisteByOccCode", ex)
+            ' Nothing on a Boolean is False, so a failed check reads as "code not taken".
+            result = Nothing
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Check OccCode is already existed or not
+    ''' return OccID exist
+    ''' </summary>
+    Public Overloads Shared Function ExisteByOccCodeOnly(OccCode As String) As String
+        Dim result As String
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMExistsCMOccupation_ByOccCodeOnly", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+
+                    ' VarChar(50) is enough for a NewID value of 36 characters.
+                    cmd.Parameters.Add("@OccID", SqlDbType.VarChar, 50).Direction = ParameterDirection.Output
+                    cmd.Parameters.AddWithValue("@OccCode", OccCode)
+
+                    cmd.ExecuteNonQuery()
+
+                    ' A null output means no occupation has this code.
+                    If cmd.Parameters("@OccID").Value IsNot DBNull.Value Then
+                        result = cmd.Parameters("@OccID").Value.ToString()
+                    Else
+                        result = String.Empty
+                    End If
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("ExisteByOccCodeOnly", ex)
+            ' Returns an empty string both when the code is free and when the check fails.
+            result = String.Empty
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Check OccName is already existed
+    ''' </summary>
+    Public Shared Function ExisteByOccName(OccID As String, OccName As String) As Boolean
+        Dim result As Boolean
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMExistsCMOccupation_ByOccName", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.Parameters.AddWithValue("@OccID", OccID)
+                    ' A Nothing OccName throws here and is logged, and the method returns False.
+                    ' Trimming means " Nurse " is checked as "Nurse".
+                    cmd.Parameters.AddWithValue("@OccName", OccName.Trim())
+
+                    ' Execute the command and get value
+                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("ExisteByOccName", ex)
+            result = Nothing
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Check OccNameEng is already existed
+    ''' </summary>
+    Public Shared Function ExisteByOccNameEng(OccID As String, OccName As String) As Boolean
+        Dim result As Boolean
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMExistsCMOccupation_ByOccNameEng", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.Parameters.AddWithValue("@OccID", OccID)
+                    ' The parameter is named OccName but holds the English name. It is trimmed the
+                    ' same way as in ExisteByOccName.
+                    cmd.Parameters.AddWithValue("@OccNameEng", OccName.Trim())
+
+                    ' Execute the command and get value
+                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("ExisteByOccNameEng", ex)
+            result = Nothing
+        End Try
+
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Checks if this object is used.
+    ''' </summary>
+    Public Shared Function UsedOccID(OccID As String) As Boolean
+        Dim result As Boolean
+
+        Try
+            Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
+                conn.Open()
+
+                Using cmd As New SqlCommand("CMUsedCMOccupation", conn)
+
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.Parameters.AddWithValue("@OccID", OccID)
+
+                    ' Any positive count means the occupation is in use.
+                    cmd.Parameters.Add("@HaveUsed", SqlDbType.BigInt).Direction = ParameterDirection.Output
+
+                    cmd.ExecuteNonQuery()
+
+                    Dim tempCount As Object = cmd.Parameters("@HaveUsed").Value
+                    If tempCount IsNot DBNull.Value Then
+                        result = (Convert.ToInt64(tempCount) > 0)
+                    Else
+                        result = False
+                    End If
+                End Using
+            End Using
+
+        Catch ex As Exception
+            log.Error("UsedOccID", ex)
+                ' Errors read as "not used", the same as a zero or null count.
+                result = False
+        End Try
+
+        Return result
+    End Function
+
+#End Region
+
+End Class
