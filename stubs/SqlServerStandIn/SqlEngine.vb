@@ -115,8 +115,9 @@ Public Class SqlEngine
         result.Names = New List(Of String)
         result.Columns = New List(Of TdsType)
         For i = 0 To reader.FieldCount - 1
+            Dim ordinal As Integer = i
             result.Names.Add(reader.GetName(i))
-            Dim values = result.Rows.Select(Function(r) r(i)).Where(Function(v) v IsNot DBNull.Value).ToList()
+            Dim values = result.Rows.Select(Function(r) r(ordinal)).Where(Function(v) v IsNot DBNull.Value).ToList()
             result.Columns.Add(TdsType.ForColumn(If(declared(i), ""), values))
         Next
         Return result
