@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
-
 ' Stand-in for SQL Server: a TDS 7.4 listener on 127.0.0.1 that speaks as much of the protocol as
 ' Microsoft.Data.SqlClient uses with Encrypt=False (PRELOGIN, LOGIN7, RPC, SQL batch, attention)
 ' and hands every command on to SqlEngine, which runs it in SQLite.
