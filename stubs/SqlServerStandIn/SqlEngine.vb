@@ -26,6 +26,8 @@ Public Class SqlEngine
     Private ReadOnly _keepAlive As SqliteConnection
     Private ReadOnly _procedures As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly _lock As New Object
+    ' Each table column's full declared type, such as decimal(18,4), keyed "table.column".
+    Private ReadOnly _columnTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     ''' <summary>Creates the script's tables in a new in-memory SQLite database and keeps its procedures.</summary>
     Sub New(schemaPath As String)
@@ -44,6 +46,13 @@ Public Class SqlEngine
                 End Using
             End If
         Next
+        Using cmd As New SqliteCommand("SELECT m.name, p.name, p.type FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type = 'table'", _keepAlive)
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                While reader.Read()
+                    _columnTypes(reader.GetString(0) & "." & reader.GetString(1)) = reader.GetString(2)
+                End While
+            End Using
+        End Using
     End Sub
 
     ''' <summary>Each session keeps its own connection to the shared database.</summary>
@@ -101,13 +110,15 @@ Public Class SqlEngine
         Return cmd
     End Function
 
-    Private Shared Function ReadResult(reader As SqliteDataReader) As StatementResult
+    Private Function ReadResult(reader As SqliteDataReader) As StatementResult
         Dim result As New StatementResult With {.RecordsAffected = reader.RecordsAffected}
         If reader.FieldCount = 0 Then Return result
-        ' The declared type is read while a row is current, since an expression has none of its own.
+        ' Microsoft.Data.Sqlite gives a declared type without its "(18,4)", so a table column's type
+        ' comes from the schema; an expression's is read while a row is current.
+        Dim origins As String() = reader.GetSchemaTable().Rows.Cast(Of DataRow)().Select(Function(c) c("BaseTableName").ToString() & "." & c("BaseColumnName").ToString()).ToArray()
         Dim declared(reader.FieldCount - 1) As String
         While reader.Read()
-            If result.Rows.Count = 0 Then declared = Enumerable.Range(0, reader.FieldCount).Select(Function(i) DeclaredType(reader, i)).ToArray()
+            If result.Rows.Count = 0 Then declared = Enumerable.Range(0, reader.FieldCount).Select(Function(i) DeclaredType(reader, i, origins(i))).ToArray()
             Dim row(reader.FieldCount - 1) As Object
             reader.GetValues(row)
             result.Rows.Add(row)
@@ -123,7 +134,9 @@ Public Class SqlEngine
         Return result
     End Function
 
-    Private Shared Function DeclaredType(reader As SqliteDataReader, ordinal As Integer) As String
+    Private Function DeclaredType(reader As SqliteDataReader, ordinal As Integer, origin As String) As String
+        Dim full As String = Nothing
+        If _columnTypes.TryGetValue(origin, full) Then Return full
         Try
             Return reader.GetDataTypeName(ordinal)
         Catch ex As InvalidOperationException

@@ -54,10 +54,7 @@ Public Class TdsType
         ElseIf decl.StartsWith("decimal") OrElse decl.StartsWith("numeric") OrElse decl.Contains("money") Then
             Dim ps As Match = Regex.Match(decl, "\((\d+)\s*(?:,\s*(\d+))?\)")
             Dim precision As Byte = If(ps.Success, CByte(ps.Groups(1).Value), CByte(18))
-            ' SQLite's declared type comes without its "(18,4)", so the scale is then the most
-            ' decimal places among the values, not 0, which would round 2.5 to 2.
-            Dim valueScale As Integer = values.Select(Function(v) (Decimal.GetBits(Convert.ToDecimal(v, CultureInfo.InvariantCulture))(3) >> 16) And &HFF).DefaultIfEmpty(0).Max()
-            Dim scale As Byte = If(ps.Groups(2).Success, CByte(ps.Groups(2).Value), If(decl.Contains("money"), CByte(4), CByte(Math.Min(valueScale, precision))))
+            Dim scale As Byte = If(ps.Groups(2).Success, CByte(ps.Groups(2).Value), If(decl.Contains("money"), CByte(4), CByte(0)))
             Return New TdsType With {.Code = &H6A, .Length = 17, .Precision = precision, .Scale = scale}
         ElseIf decl.Contains("date") OrElse decl.Contains("time") Then
             Return New TdsType With {.Code = &H6F, .Length = 8}
