@@ -8,7 +8,8 @@ Imports log4net
 ''' <summary>
 ''' Base for one member record: holds the row's fields and reads and writes them through the CM
 ''' stored procedures. Every data method catches its own exceptions and logs them under the
-''' method's name. Callers see only False, Nothing or an unchanged object, never the exception.
+''' method's name. Save and Update return False and GetAllCMMember returns Nothing for them;
+''' Existe, Load and Remove pass them on to the caller.
 ''' </summary>
 Public MustInherit Class CMMemberBase
 
@@ -65,8 +66,8 @@ Public MustInherit Class CMMemberBase
 #Region " Data Access Methods "
     ''' <summary>
     ''' Returns True only when the procedure's scalar converts to a number above zero. A null
-    ''' scalar converts to 0 and gives False. A failed connection or query also gives False, so
-    ''' "not found" and "could not check" look the same to the caller.
+    ''' scalar converts to 0 and gives False. A failed connection or query is passed on, so
+    ''' "not found" and "could not check" do not look the same to the caller.
     ''' </summary>
     Public Shared Function Existe(ByVal MemberID As String) As Boolean
         Try
@@ -79,9 +80,9 @@ Public MustInherit Class CMMemberBase
                 End Using
             End Using
         Catch ex As Exception
-            ' The exception is logged here and turned into False.
+            ' The exception is logged here and passed on.
             CMMemberBase.log.Error("Existe", ex)
-            Return False
+            Throw
         End Try
     End Function
 
@@ -167,8 +168,9 @@ Public MustInherit Class CMMemberBase
             End Using
         Catch ex As Exception
             ' An exception partway through leaves the object mixed: properties assigned before
-            ' the failing column hold new values, the rest keep old ones.
+            ' the failing column hold new values, the rest keep old ones. So it is passed on.
             CMMemberBase.log.Error("Load", ex)
+            Throw
         End Try
     End Sub
 
@@ -238,6 +240,7 @@ Public MustInherit Class CMMemberBase
             End Using
             ' Reached only when ExecuteNonQuery did not throw. The affected row count is not
             ' read.
+            Me.IsNew = False
             Return True
         Catch ex As Exception
             CMMemberBase.log.Error("Insert", ex)
@@ -296,8 +299,8 @@ Public MustInherit Class CMMemberBase
     End Function
 
     ''' <summary>
-    ''' Deletes by ID with no return value. Failures are logged only, so the caller cannot tell
-    ''' a failed delete from a successful one.
+    ''' Deletes by ID with no return value. Failures are logged and passed on, so the caller can
+    ''' tell a failed delete from a successful one.
     ''' </summary>
     Public Shared Sub Remove(ByVal MemberID As String)
         Try
@@ -311,6 +314,7 @@ Public MustInherit Class CMMemberBase
             End Using
         Catch ex As Exception
             CMMemberBase.log.Error("Remove", ex)
+            Throw
         End Try
     End Sub
 
@@ -544,7 +548,8 @@ Public MustInherit Class CMMemberBase
         End Set
     End Property
     ''' <summary>
-    ''' Not saved to the database. It only steers Save, and neither Load nor Insert changes it.
+    ''' Not saved to the database. It only steers Save. Load leaves it, a successful Insert
+    ''' clears it.
     ''' </summary>
     Public Property IsNew As Boolean
         Get

@@ -39,8 +39,8 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("RowCount", ex)
-            ' Nothing on an Integer is 0, so a failed count looks the same as an empty table.
-            result = Nothing
+            ' The error is passed on, so a failed count does not look like an empty table.
+            Throw
         End Try
 
         Return result
@@ -144,8 +144,8 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("ExisteByOccCode", ex)
-            ' Nothing on a Boolean is False, so a failed check reads as "code not taken".
-            result = Nothing
+            ' The error is passed on, so a failed check does not read as "code not taken".
+            Throw
         End Try
 
         Return result
@@ -183,8 +183,8 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("ExisteByOccCodeOnly", ex)
-            ' Returns an empty string both when the code is free and when the check fails.
-            result = String.Empty
+            ' The error is passed on, so only a free code gives an empty string.
+            Throw
         End Try
 
         Return result
@@ -204,7 +204,7 @@ Public Class CMOccupation
 
                     cmd.CommandType = CommandType.StoredProcedure
                     cmd.Parameters.AddWithValue("@OccID", OccID)
-                    ' A Nothing OccName throws here and is logged, and the method returns False.
+                    ' A Nothing OccName throws here, and the error is logged and passed on.
                     ' Trimming means " Nurse " is checked as "Nurse".
                     cmd.Parameters.AddWithValue("@OccName", OccName.Trim())
 
@@ -215,7 +215,7 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("ExisteByOccName", ex)
-            result = Nothing
+            Throw
         End Try
 
         Return result
@@ -246,7 +246,7 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("ExisteByOccNameEng", ex)
-            result = Nothing
+            Throw
         End Try
 
         Return result
@@ -283,8 +283,8 @@ Public Class CMOccupation
 
         Catch ex As Exception
             log.Error("UsedOccID", ex)
-                ' Errors read as "not used", the same as a zero or null count.
-                result = False
+                ' Errors are passed on, so they do not read as "not used".
+                Throw
         End Try
 
         Return result

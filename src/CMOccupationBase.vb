@@ -7,8 +7,8 @@ Imports Microsoft.VisualBasic
 
 ''' <summary>
 ''' Base for an occupation record. Each instance holds one row, and the shared members run the
-''' stored procedures. Every database error is logged and turned into a default return value
-''' instead of being rethrown.
+''' stored procedures. Every database error is logged. Save and Update return False and
+''' GetAllCMOccupation returns Nothing for it; Existe, Load and Remove pass it on to the caller.
 ''' </summary>
 Public MustInherit Class CMOccupationBase
 
@@ -199,9 +199,8 @@ Public MustInherit Class CMOccupationBase
 			End Using
 		Catch ex As Exception
 			log.[Error]("Existe", ex)
-			' An error also gives False, so "not found" and "lookup failed" look the same to
-			' callers.
-			result = False
+			' An error is passed on, so "not found" and "lookup failed" do not look the same.
+			Throw
 		End Try
 
 		Return result
@@ -269,8 +268,9 @@ Public MustInherit Class CMOccupationBase
 			End Using
 		Catch ex As Exception
 			' A failure midway leaves the object partly filled, because the columns are copied
-			' one at a time.
+			' one at a time, so the error is passed on to the caller.
 			log.[Error]("Load", ex)
+			Throw
 		End Try
 	End Sub
 
@@ -278,8 +278,7 @@ Public MustInherit Class CMOccupationBase
 	Public Function Save() As Boolean
 		Dim result As Boolean
 
-		' IsNew is not cleared after a successful insert, so calling Save again on the same
-		' object inserts again.
+		' A successful insert clears IsNew, so calling Save again on the same object updates.
 		If Me.IsNew Then
 			result = Me.Insert()
 		Else
@@ -320,6 +319,7 @@ Public MustInherit Class CMOccupationBase
 
 			' True only means no exception was raised. The affected row count is not checked.
 			result = True
+			Me.IsNew = False
 		Catch ex As Exception
 			log.[Error]("Insert", ex)
 			result = False
@@ -374,8 +374,9 @@ Public MustInherit Class CMOccupationBase
 				End Using
 			End Using
 		Catch ex As Exception
-			' Failures are logged only, so the caller gets no sign that nothing was deleted.
+			' Failures are logged and passed on, so the caller knows that nothing was deleted.
 			log.[Error]("Remove", ex)
+			Throw
 		End Try
 	End Sub
 

@@ -18,6 +18,8 @@ Public Class RecordJobTests
         Dim member As New CMMember With {.MemberID = id, .MemberCode = "M-REC", .MemberName = "Somchai", .MemberImage = New Byte() {9, 8, 7, 6},
             .BirthDay = New Date(1980, 2, 3), .IssueDate = New Date(2024, 1, 10), .ExpireDate = New Date(2026, 1, 9), .ReNewDate = New Date(2025, 1, 10, 13, 14, 15), .IsNew = True}
         Assert.True(member.Save())
+        ' Saving the same object again updates the row it has just inserted.
+        Assert.True(member.Save())
 
         Dim loaded As New CMMember()
         loaded.Load(id)
@@ -45,6 +47,7 @@ Public Class RecordJobTests
         Dim occ As New CMOccupation With {.OccID = CMOccupation.NewID(), .OccCode = "O-REC", .OccName = "Teacher", .OccNameEng = "Teacher Eng",
             .CreateDate = New Date(2024, 3, 4, 5, 6, 7), .IsNew = True}
         Assert.True(occ.Save())
+        Assert.True(occ.Save())
 
         Dim loaded As New CMOccupation()
         loaded.Load(occ.OccID)
@@ -62,6 +65,18 @@ Public Class RecordJobTests
         Assert.Equal("O-REC", CStr(CMOccupation.GetAllCMOccupation().Rows.Find(occ.OccID)("OccCode")))
         CMOccupation.Remove(occ.OccID)
         Assert.False(CMOccupation.Existe(occ.OccID))
+    End Sub
+
+    <Fact>
+    Public Sub MemberAndOccupationFailuresReachTheCaller()
+        DatabaseUtilities.ConnectionString = "Server=127.0.0.1,1;Database=LorbeDor;User ID=sa;Password=x;Encrypt=False;Connect Timeout=2"
+        Try
+            Assert.Throws(Of Microsoft.Data.SqlClient.SqlException)(Sub() Call New CMMember().Load("x"))
+            Assert.Throws(Of Microsoft.Data.SqlClient.SqlException)(Sub() CMMember.Remove("x"))
+            Assert.Throws(Of Microsoft.Data.SqlClient.SqlException)(Function() CMOccupation.UsedOccID("x"))
+        Finally
+            DatabaseUtilities.ConnectionString = _db.ConnectionString
+        End Try
     End Sub
 
     <Fact>
