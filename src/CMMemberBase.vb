@@ -81,7 +81,7 @@ Public MustInherit Class CMMemberBase
             End Using
         Catch ex As Exception
             ' The exception is logged here and passed on.
-            CMMemberBase.log.Error("Existe", ex)
+            log.Error("Existe", ex)
             Throw
         End Try
     End Function
@@ -109,7 +109,7 @@ Public MustInherit Class CMMemberBase
                 End Using
             End Using
         Catch ex As Exception
-            CMMemberBase.log.Error("GetAllCMMember", ex)
+            log.Error("GetAllCMMember", ex)
             Return Nothing
         End Try
     End Function
@@ -169,7 +169,7 @@ Public MustInherit Class CMMemberBase
         Catch ex As Exception
             ' An exception partway through leaves the object mixed: properties assigned before
             ' the failing column hold new values, the rest keep old ones. So it is passed on.
-            CMMemberBase.log.Error("Load", ex)
+            log.Error("Load", ex)
             Throw
         End Try
     End Sub
@@ -243,7 +243,7 @@ Public MustInherit Class CMMemberBase
             Me.IsNew = False
             Return True
         Catch ex As Exception
-            CMMemberBase.log.Error("Insert", ex)
+            log.Error("Insert", ex)
             Return False
         End Try
     End Function
@@ -293,7 +293,7 @@ Public MustInherit Class CMMemberBase
             End Using
             Return True
         Catch ex As Exception
-            CMMemberBase.log.Error("Update", ex)
+            log.Error("Update", ex)
             Return False
         End Try
     End Function
@@ -313,7 +313,7 @@ Public MustInherit Class CMMemberBase
                 End Using
             End Using
         Catch ex As Exception
-            CMMemberBase.log.Error("Remove", ex)
+            log.Error("Remove", ex)
             Throw
         End Try
     End Sub

@@ -22,8 +22,6 @@ Public Class CMOccupation
 
 #Region "Public methods"
     Public Shared Function RowCount() As Integer
-        Dim result As Integer
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -33,7 +31,7 @@ Public Class CMOccupation
                     cmd.CommandType = CommandType.StoredProcedure
 
                     ' Execute the command and get value
-                    result = Convert.ToInt32(cmd.ExecuteScalar)
+                    Return Convert.ToInt32(cmd.ExecuteScalar)
                 End Using
             End Using
 
@@ -42,14 +40,9 @@ Public Class CMOccupation
             ' The error is passed on, so a failed count does not look like an empty table.
             Throw
         End Try
-
-        Return result
     End Function
 
     Public Shared Function GetAllCMOccupationSearch() As DataTable
-        Dim result As DataTable
-        Dim dataTable As DataTable
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -59,7 +52,7 @@ Public Class CMOccupation
                     cmd.CommandType = CommandType.StoredProcedure
 
                     ' Execute the command and use a SqlDataAdapter to fill a DataTable
-                    dataTable = New DataTable
+                    Dim dataTable As New DataTable
 
                     Using da As New SqlDataAdapter(cmd)
                         ' Fill loads only the first result set into this table.
@@ -68,24 +61,20 @@ Public Class CMOccupation
 
                     ' Set the results
                     dataTable.PrimaryKey = New DataColumn() {dataTable.Columns("OccID")}
-                    result = dataTable
+                    Return dataTable
                 End Using
             End Using
 
         Catch ex As Exception
             log.Error("GetAllCMOccupationSearch", ex)
-            result = Nothing
+            Return Nothing
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
     ''' Gets a OccName using OccID.
     ''' </summary>
     Public Shared Function GetOccNameByOccID(OccID As String) As String
-        Dim result As String
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -103,9 +92,9 @@ Public Class CMOccupation
 
                     ' A null output, as when no occupation matches, gives an empty string.
                     If cmd.Parameters("@OccName").Value IsNot DBNull.Value Then
-                        result = cmd.Parameters("@OccName").Value.ToString()
+                        Return cmd.Parameters("@OccName").Value.ToString()
                     Else
-                        result = String.Empty
+                        Return String.Empty
                     End If
                 End Using
             End Using
@@ -113,18 +102,14 @@ Public Class CMOccupation
         Catch ex As Exception
             log.Error("GetOccNameByOccID", ex)
             ' An error also gives an empty string, the same as "no such occupation".
-            result = String.Empty
+            Return String.Empty
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
     ''' Check OccCode is already existed
     ''' </summary>
     Public Shared Function ExisteByOccCode(OccID As String, OccCode As String) As Boolean
-        Dim result As Boolean
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -138,7 +123,7 @@ Public Class CMOccupation
                     cmd.Parameters.AddWithValue("@OccCode", OccCode)
 
                     ' Execute the command and get value
-                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                    Return Convert.ToInt32(cmd.ExecuteScalar) > 0
                 End Using
             End Using
 
@@ -147,8 +132,6 @@ Public Class CMOccupation
             ' The error is passed on, so a failed check does not read as "code not taken".
             Throw
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
@@ -156,8 +139,6 @@ Public Class CMOccupation
     ''' return OccID exist
     ''' </summary>
     Public Overloads Shared Function ExisteByOccCodeOnly(OccCode As String) As String
-        Dim result As String
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -174,9 +155,9 @@ Public Class CMOccupation
 
                     ' A null output means no occupation has this code.
                     If cmd.Parameters("@OccID").Value IsNot DBNull.Value Then
-                        result = cmd.Parameters("@OccID").Value.ToString()
+                        Return cmd.Parameters("@OccID").Value.ToString()
                     Else
-                        result = String.Empty
+                        Return String.Empty
                     End If
                 End Using
             End Using
@@ -186,16 +167,12 @@ Public Class CMOccupation
             ' The error is passed on, so only a free code gives an empty string.
             Throw
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
     ''' Check OccName is already existed
     ''' </summary>
     Public Shared Function ExisteByOccName(OccID As String, OccName As String) As Boolean
-        Dim result As Boolean
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -209,7 +186,7 @@ Public Class CMOccupation
                     cmd.Parameters.AddWithValue("@OccName", OccName.Trim())
 
                     ' Execute the command and get value
-                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                    Return Convert.ToInt32(cmd.ExecuteScalar) > 0
                 End Using
             End Using
 
@@ -217,16 +194,12 @@ Public Class CMOccupation
             log.Error("ExisteByOccName", ex)
             Throw
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
     ''' Check OccNameEng is already existed
     ''' </summary>
     Public Shared Function ExisteByOccNameEng(OccID As String, OccName As String) As Boolean
-        Dim result As Boolean
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -240,7 +213,7 @@ Public Class CMOccupation
                     cmd.Parameters.AddWithValue("@OccNameEng", OccName.Trim())
 
                     ' Execute the command and get value
-                    result = Convert.ToInt32(cmd.ExecuteScalar) > 0
+                    Return Convert.ToInt32(cmd.ExecuteScalar) > 0
                 End Using
             End Using
 
@@ -248,16 +221,12 @@ Public Class CMOccupation
             log.Error("ExisteByOccNameEng", ex)
             Throw
         End Try
-
-        Return result
     End Function
 
     ''' <summary>
     ''' Checks if this object is used.
     ''' </summary>
     Public Shared Function UsedOccID(OccID As String) As Boolean
-        Dim result As Boolean
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -272,11 +241,11 @@ Public Class CMOccupation
 
                     cmd.ExecuteNonQuery()
 
-                    Dim tempCount As Object = cmd.Parameters("@HaveUsed").Value
-                    If tempCount IsNot DBNull.Value Then
-                        result = (Convert.ToInt64(tempCount) > 0)
+                    Dim haveUsed As Object = cmd.Parameters("@HaveUsed").Value
+                    If haveUsed IsNot DBNull.Value Then
+                        Return (Convert.ToInt64(haveUsed) > 0)
                     Else
-                        result = False
+                        Return False
                     End If
                 End Using
             End Using
@@ -284,10 +253,8 @@ Public Class CMOccupation
         Catch ex As Exception
             log.Error("UsedOccID", ex)
                 ' Errors are passed on, so they do not read as "not used".
-                Throw
+            Throw
         End Try
-
-        Return result
     End Function
 
 #End Region

@@ -181,8 +181,6 @@ Public MustInherit Class CMOccupationBase
 #Region "public static methods"
 
 	Public Shared Function Existe(OccID As String) As Boolean
-		Dim result As Boolean
-
 		Try
 			Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
 				conn.Open()
@@ -194,21 +192,17 @@ Public MustInherit Class CMOccupationBase
 
 					' No row makes ExecuteScalar return Nothing, which converts to 0 and so
 					' reads as False.
-					result = Convert.ToInt32(cmd.ExecuteScalar()) > 0
+					Return Convert.ToInt32(cmd.ExecuteScalar()) > 0
 				End Using
 			End Using
 		Catch ex As Exception
-			log.[Error]("Existe", ex)
+			log.Error("Existe", ex)
 			' An error is passed on, so "not found" and "lookup failed" do not look the same.
 			Throw
 		End Try
-
-		Return result
 	End Function
 
 	Public Shared Function GetAllCMOccupation() As DataTable
-		Dim result As DataTable
-
 		Try
 			Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
 				conn.Open()
@@ -226,16 +220,14 @@ Public MustInherit Class CMOccupationBase
 					' The OccID key lets callers use Rows.Find. Duplicate OccID values make
 					' this assignment throw, and the method then returns Nothing.
 					table.PrimaryKey = {table.Columns("OccID")}
-					result = table
+					Return table
 				End Using
 			End Using
 		Catch ex As Exception
-			log.[Error]("GetAllCMOccupation", ex)
+			log.Error("GetAllCMOccupation", ex)
 			' Callers must check for Nothing before using the table.
-			result = Nothing
+			Return Nothing
 		End Try
-
-		Return result
 	End Function
 
 	Public Overridable Sub Load(OccID As String)
@@ -269,29 +261,23 @@ Public MustInherit Class CMOccupationBase
 		Catch ex As Exception
 			' A failure midway leaves the object partly filled, because the columns are copied
 			' one at a time, so the error is passed on to the caller.
-			log.[Error]("Load", ex)
+			log.Error("Load", ex)
 			Throw
 		End Try
 	End Sub
 
 
 	Public Function Save() As Boolean
-		Dim result As Boolean
-
 		' A successful insert clears IsNew, so calling Save again on the same object updates.
 		If Me.IsNew Then
-			result = Me.Insert()
+			Return Me.Insert()
 		Else
-			result = Me.Update()
+			Return Me.Update()
 		End If
-
-		Return result
 	End Function
 
 
 	Private Function Insert() As Boolean
-		Dim result As Boolean
-
 		Try
 			Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
 				conn.Open()
@@ -318,20 +304,16 @@ Public MustInherit Class CMOccupationBase
 			End Using
 
 			' True only means no exception was raised. The affected row count is not checked.
-			result = True
 			Me.IsNew = False
+			Return True
 		Catch ex As Exception
-			log.[Error]("Insert", ex)
-			result = False
+			log.Error("Insert", ex)
+			Return False
 		End Try
-
-		Return result
 	End Function
 
 
 	Public Function Update() As Boolean
-		Dim result As Boolean
-
 		Try
 			Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
 				conn.Open()
@@ -352,13 +334,11 @@ Public MustInherit Class CMOccupationBase
 			End Using
 
 			' True even if no row has this OccID, since the affected row count is ignored.
-			result = True
+			Return True
 		Catch ex As Exception
-			log.[Error]("Update", ex)
-			result = False
+			log.Error("Update", ex)
+			Return False
 		End Try
-
-		Return result
 	End Function
 
 
@@ -375,7 +355,7 @@ Public MustInherit Class CMOccupationBase
 			End Using
 		Catch ex As Exception
 			' Failures are logged and passed on, so the caller knows that nothing was deleted.
-			log.[Error]("Remove", ex)
+			log.Error("Remove", ex)
 			Throw
 		End Try
 	End Sub

@@ -23,8 +23,6 @@ Public Class CMOption
     ''' Returns 0 on error, the same as an empty table.
     ''' </summary>
     Public Shared Function RowCount() As Integer
-        Dim result As Integer
-
         Try
             Using conn As New SqlConnection(DatabaseUtilities.ConnectionString)
                 conn.Open()
@@ -34,16 +32,14 @@ Public Class CMOption
                     cmd.CommandType = CommandType.StoredProcedure
 
                     ' Execute the command and get value
-                    result = Convert.ToInt32(cmd.ExecuteScalar)
+                    Return Convert.ToInt32(cmd.ExecuteScalar)
                 End Using
             End Using
 
         Catch ex As Exception
             log.Error("RowCount", ex)
-            result = Nothing
+            Return 0
         End Try
-
-        Return result
     End Function
 
 #End Region

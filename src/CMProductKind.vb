@@ -203,9 +203,9 @@ Public Class CMProductKind
                     cmd.Parameters.AddWithValue("@KindID", KindID)
                     cmd.Parameters.Add("@HaveUsed", SqlDbType.BigInt).Direction = ParameterDirection.Output
                     cmd.ExecuteNonQuery()
-                    Dim VResult As Object = (cmd.Parameters("@HaveUsed").Value)
-                    If VResult IsNot DBNull.Value Then
-                        Return (Convert.ToInt64(VResult) > 0)
+                    Dim haveUsed As Object = cmd.Parameters("@HaveUsed").Value
+                    If haveUsed IsNot DBNull.Value Then
+                        Return (Convert.ToInt64(haveUsed) > 0)
                     Else
                         Return False
                     End If

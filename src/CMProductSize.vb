@@ -72,7 +72,7 @@ Public Class CMProductSize
                     sqlComm.Parameters.Add("@SizeName", SqlDbType.NVarChar, 200).Direction = ParameterDirection.Output
                     sqlComm.ExecuteNonQuery()
                     If sqlComm.Parameters("@SizeName").Value IsNot DBNull.Value Then
-                        Return (sqlComm.Parameters("@SizeName").Value).ToString()
+                        Return sqlComm.Parameters("@SizeName").Value.ToString()
                     Else
                         Return String.Empty
                     End If
@@ -119,7 +119,7 @@ Public Class CMProductSize
                     sqlComm.Parameters.AddWithValue("@SizeCode", SizeCode)
                     sqlComm.ExecuteNonQuery()
                     If sqlComm.Parameters("@SizeID").Value IsNot DBNull.Value Then
-                        Return (sqlComm.Parameters("@SizeID").Value).ToString()
+                        Return sqlComm.Parameters("@SizeID").Value.ToString()
                     Else
                         Return String.Empty
                     End If
